@@ -28,4 +28,14 @@ Module [Global]
         End Try
     End Function
 
+    ' Opens a web page: through xdg-open on Unix, where Mono's Process.Start(url) cannot, and
+    ' through Process.Start(url) elsewhere.
+    Public Sub OpenWebPage(ByVal url As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", url)
+        Else
+            System.Diagnostics.Process.Start(url)
+        End If
+    End Sub
+
 End Module

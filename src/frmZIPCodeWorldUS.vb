@@ -68,7 +68,7 @@ Public Class frmZIPCodeWorldUS
             Case "Subscribe"
 
                 ' This uses the saved key, not the text box.
-                System.Diagnostics.Process.Start("http://www.symeza.com/subscribe.aspx?packageid=5&license=" + License_Key)
+                OpenWebPage("http://www.symeza.com/subscribe.aspx?packageid=5&license=" + License_Key)
 
             Case "About"
 
@@ -259,7 +259,7 @@ Public Class frmZIPCodeWorldUS
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        System.Diagnostics.Process.Start("http://www.symeza.com")
+        OpenWebPage("http://www.symeza.com")
     End Sub
 
 #Region "Setting"

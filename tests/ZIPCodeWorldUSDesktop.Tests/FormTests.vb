@@ -83,6 +83,23 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub Subscribe_OpensPageWithSavedKey()
+        Dim form As frmZIPCodeWorldUS = StartForm("saved-key", Nothing)
+        form.txtLicense.Text = "edited"
+        Dim address As String = Opened(Sub() ClickToolBar(form, form.btnSubscribe))
+        Assert.StartsWith("http://", address)
+        Assert.EndsWith("&license=saved-key", address)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Logo_OpensWebSite()
+        Dim form As frmZIPCodeWorldUS = StartForm("", Nothing)
+        Assert.StartsWith("http://", Opened(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.PictureBox1, New Object() {EventArgs.Empty})))
+        form.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Exit_ClosesOnlyWhenConfirmed()
         Dim form As frmZIPCodeWorldUS = StartForm("", Nothing)
         Assert.Equal({"Do you want to Exit?"}, Dialogs(Sub() ClickToolBar(form, form.btnExit), Sub(f) f.DialogResult = DialogResult.No))

@@ -45,6 +45,24 @@ Module Helpers
         GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(button)})
     End Sub
 
+    ' A path in the checkout, from the test's output folder bin/<Configuration>/net48.
+    Function RepoPath(ByVal ParamArray parts() As String) As String
+        Return Path.GetFullPath(Path.Combine(New String() {AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."}.Concat(parts).ToArray()))
+    End Function
+
+    ' Runs action with the xdg-open stand-in from stubs/bin first on PATH; returns the address it was handed.
+    Function Opened(ByVal action As Action) As String
+        Dim log As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Environment.SetEnvironmentVariable("PATH", RepoPath("stubs", "bin") & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        action()
+        For i As Integer = 1 To 50
+            If New FileInfo(log).Length > 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return File.ReadAllText(log).Trim()
+    End Function
+
     Function CallPrivate(ByVal form As Form, ByVal name As String) As Object
         Return form.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
     End Function

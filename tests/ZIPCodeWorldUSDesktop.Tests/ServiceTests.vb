@@ -44,8 +44,8 @@ Public Class StandIn
     Private ReadOnly service As System.Diagnostics.Process
 
     Public Sub New()
-        Dim output As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar))
-        Dim dll As String = Path.Combine(output.FullName, "..", "..", "..", "..", "..", "stubs", "ZIPCodeWorldUSService", "bin", output.Parent.Name, "net10.0", "ZIPCodeWorldUSService.dll")
+        Dim configuration As String = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)).Parent.Name
+        Dim dll As String = RepoPath("stubs", "ZIPCodeWorldUSService", "bin", configuration, "net10.0", "ZIPCodeWorldUSService.dll")
         Dim url As String = New Uri(New ZIPCodeWorldUS_WebService.ZIPCodeWorldUS_WebService().Url).GetLeftPart(UriPartial.Authority)
         service = System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("dotnet", """" & dll & """ --urls " & url) With {.UseShellExecute = False})
         For i As Integer = 1 To 100
