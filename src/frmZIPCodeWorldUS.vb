@@ -43,11 +43,9 @@ Public Class frmZIPCodeWorldUS
         txtLicense.Text = License_Key
 
         If License_Key = "" Then
-            ' Index 1 is Subscribe because of the toolbar's AddRange order. Reordering the buttons
-            ' changes what is hidden.
-            ToolBar1.Buttons(1).Visible = False
+            btnSubscribe.Visible = False
         Else
-            ToolBar1.Buttons(1).Visible = True
+            btnSubscribe.Visible = True
         End If
 
 
