@@ -15,10 +15,10 @@ Public Class frmFreeLicense
             Exit Sub
         End If
 
-        Dim fd As New ZIPCodeWorldUS_WebService.ZIPCodeWorldUS_WebService()
+        Dim webService As New ZIPCodeWorldUS_WebService.ZIPCodeWorldUS_WebService()
 
         Try
-            License_Key = fd.FreeLicense(txtEmail.Text)
+            License_Key = webService.FreeLicense(txtEmail.Text)
             [Global].SaveSetting()
             Close()
 

@@ -70,10 +70,10 @@ Public Class frmZIPCodeWorldUS
 
             Case "About"
 
-                Dim frmForm As New frmAbout()
-                frmForm.Owner = Me
-                frmForm.ShowDialog(Me)
-                frmForm = Nothing
+                Dim aboutForm As New frmAbout()
+                aboutForm.Owner = Me
+                aboutForm.ShowDialog(Me)
+                aboutForm = Nothing
 
             Case "Exit"
 
@@ -180,12 +180,12 @@ Public Class frmZIPCodeWorldUS
 #Region "ZIPCodeWorldUS Process"
 
     Private Sub Process()
-        Dim fd As New ZIPCodeWorldUS_WebService.ZIPCodeWorldUS_WebService()
+        Dim webService As New ZIPCodeWorldUS_WebService.ZIPCodeWorldUS_WebService()
         Dim ret As New ZIPCodeWorldUS_WebService.ZIPCODEWORLD_US()
 
         Try
 
-            ret = fd.ZIPCodeWorld_US(txtLookup.Text, txtLicense.Text)
+            ret = webService.ZIPCodeWorld_US(txtLookup.Text, txtLicense.Text)
 
             txtAreaCode.Text = ret.AREA_CODE
             txtCreditsAvailable.Text = ret.CREDITSAVAILABLE
