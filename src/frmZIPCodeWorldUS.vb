@@ -181,7 +181,7 @@ Public Class frmZIPCodeWorldUS
 
     Private Sub Process()
         Dim webService As New ZIPCodeWorldUS_WebService.ZIPCodeWorldUS_WebService()
-        Dim ret As New ZIPCodeWorldUS_WebService.ZIPCODEWORLD_US()
+        Dim ret As ZIPCodeWorldUS_WebService.ZIPCODEWORLD_US
 
         Try
 
